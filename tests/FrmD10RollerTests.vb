@@ -1,0 +1,106 @@
+Imports Xunit
+
+' Each test shows a new form and clicks its buttons as a user would; the dice are random, so the
+' rules are checked against whatever each die shows.
+Public Class FrmD10RollerTests
+	Implements IDisposable
+
+	Private ReadOnly Form As New FrmD10Roller()
+
+	Public Sub New()
+		Form.Show()
+	End Sub
+
+	Public Sub Dispose() Implements IDisposable.Dispose
+		Form.Dispose()
+	End Sub
+
+	Private Function Find(ByVal name As String) As Object
+		Return Form.Controls.Find(name, True)(0)
+	End Function
+
+	Private Function Die(ByVal n As Integer) As String
+		Return Find("Label" & n).Text
+	End Function
+
+	Private Function Status(ByVal n As Integer) As String
+		Return Find("Label" & n & "S").Text.Trim()
+	End Function
+
+	Private Sub AssertEveryDieBlank()
+		For n = 1 To 10
+			Assert.Equal("-", Die(n))
+			Assert.Equal("", Status(n))
+		Next
+	End Sub
+
+	' Chooses the number of dice, rolls, and checks that only dice 1 to that number are shown.
+	Private Sub RollAndCheck(ByVal dice As Integer, ByVal judge As Action(Of Integer, Integer))
+		Find("Opt" & dice).PerformClick()
+		Form.CmdRoll.PerformClick()
+		For n = 1 To 10
+			If n <= dice Then
+				judge(n, Integer.Parse(Die(n)))
+			Else
+				Assert.Equal("-", Die(n))
+				Assert.Equal("", Status(n))
+			End If
+		Next
+	End Sub
+
+	<Fact>
+	Public Sub StartShowsEveryDieBlank()
+		AssertEveryDieBlank()
+	End Sub
+
+	<Fact>
+	Public Sub RollShowsOneToTenOnTheChosenDiceOnly()
+		' A roll against a difficulty first leaves statuses that the plain rolls must blank.
+		Form.Check.Checked = True
+		Form.CmdRoll.PerformClick()
+		Form.Check.Checked = False
+		For dice = 10 To 1 Step -1
+			RollAndCheck(dice, Sub(n, value)
+				                   Assert.InRange(value, 1, 10)
+				                   Assert.Equal("", Status(n))
+			                   End Sub)
+		Next
+	End Sub
+
+	<Fact>
+	Public Sub RollAgainstADifficultyJudgesEachDieAsANumber()
+		Form.Check.Checked = True
+		Dim seen As New HashSet(Of Integer)
+		For roll = 0 To 199
+			RollAndCheck(10 - roll Mod 10, Sub(n, value)
+				                               seen.Add(value)
+				                               Assert.Equal(If(value >= 6, "Success", If(value = 1, "Botch", "")), Status(n))
+			                               End Sub)
+		Next
+		' 10 against "6" is a Success only when compared as numbers.
+		Assert.Superset(New HashSet(Of Integer) From {1, 5, 10}, seen)
+	End Sub
+
+	<Fact>
+	Public Sub DifficultyThatIsNotANumberStopsAfterTheFirstDie()
+		Form.Check.Checked = True
+		Form.Opt10.PerformClick()
+		Form.ComboD.Text = "six"
+		Assert.Throws(Of InvalidCastException)(Sub() Form.CmdRoll.PerformClick())
+		Assert.InRange(Integer.Parse(Die(1)), 1, 10)
+		For n = 2 To 10
+			Assert.Equal("-", Die(n))
+		Next
+	End Sub
+
+	<Fact>
+	Public Sub ClearBlanksEveryDieAfterARoll()
+		' Against a difficulty of 2 every die reads Success or Botch, so every status needs clearing.
+		Form.Check.Checked = True
+		Form.ComboD.Text = "2"
+		Form.Opt10.PerformClick()
+		Form.CmdRoll.PerformClick()
+		Form.CmdClear.PerformClick()
+		AssertEveryDieBlank()
+	End Sub
+End Class
