@@ -74,182 +74,180 @@ Friend Class FrmD10Roller
 		If Check.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			'If only one die is to be rolled
 			If Opt1.Checked = True Then
-				' Rnd returns a value from 0 up to but not including 1, so 9 * Rnd() + 1 runs from
-				' 1 to just below 10. CInt rounds that to a whole number from 1 to 10. For example
-				' 0.95 gives 9.55, which rounds to 10, and 0.02 gives 1.18, which rounds to 1.
-				' CInt rounds halves to the even number, so 4.5 becomes 4.
-				Int1 = CInt((9 * Rnd()) + 1)
+				' Rnd returns a value from 0 up to but not including 1, so Int(10 * Rnd()) is a
+				' whole number from 0 to 9, each as likely, and adding 1 gives 1 to 10.
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				'if 2 dice are to be rolled
 			ElseIf Opt2.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				' Randomize reseeds the generator from the system timer before each further die.
 				' Each value stays in the range 1 to 10 either way.
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				'if three dice are to be rolled
 			ElseIf Opt3.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				'if 4 dice are to be rolled
 			ElseIf Opt4.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				'if 5 dice are to be rolled
 			ElseIf Opt5.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				'if 6 dice to be rolled
 			ElseIf Opt6.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 			ElseIf Opt7.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 			ElseIf Opt8.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 				Randomize()
-				Int8 = CInt((9 * Rnd()) + 1)
+				Int8 = CInt(Int(10 * Rnd()) + 1)
 				Label8.Text = CStr(Int8)
 			ElseIf Opt9.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 				Randomize()
-				Int8 = CInt((9 * Rnd()) + 1)
+				Int8 = CInt(Int(10 * Rnd()) + 1)
 				Label8.Text = CStr(Int8)
 				Randomize()
-				Int9 = CInt((9 * Rnd()) + 1)
+				Int9 = CInt(Int(10 * Rnd()) + 1)
 				Label9.Text = CStr(Int9)
 			Else
 				' This branch also runs when no option is selected. The designer checks none, so
 				' that is the state at startup, and ten dice are rolled.
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 				Randomize()
-				Int8 = CInt((9 * Rnd()) + 1)
+				Int8 = CInt(Int(10 * Rnd()) + 1)
 				Label8.Text = CStr(Int8)
 				Randomize()
-				Int9 = CInt((9 * Rnd()) + 1)
+				Int9 = CInt(Int(10 * Rnd()) + 1)
 				Label9.Text = CStr(Int9)
 				Randomize()
-				Int10 = CInt((9 * Rnd()) + 1)
+				Int10 = CInt(Int(10 * Rnd()) + 1)
 				Label10.Text = CStr(Int10)
 			End If
 			'if checking against difficulties
@@ -258,7 +256,7 @@ Friend Class FrmD10Roller
 			If Opt1.Checked = True Then
 				' In checking mode each die is rolled, shown and judged before the next one is
 				' rolled.
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				' Comparing an Integer with the combo text converts the text to a number, so the
 				' test is numeric. A 10 against "6" is a success, even though "10" sorts below "6"
@@ -278,7 +276,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 2 dice to check
 			ElseIf Opt2.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -288,7 +286,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -299,7 +297,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 3 dice to check
 			ElseIf Opt3.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -309,7 +307,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -319,7 +317,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -330,7 +328,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 4 dice to check
 			ElseIf Opt4.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -340,7 +338,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -350,7 +348,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -360,7 +358,7 @@ Friend Class FrmD10Roller
 					Label3S.Text = " "
 				End If
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				If Int4 >= ComboD.Text Then
 					Label4S.Text = "Success"
@@ -371,7 +369,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 5 dice to check
 			ElseIf Opt5.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -381,7 +379,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -391,7 +389,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -401,7 +399,7 @@ Friend Class FrmD10Roller
 					Label3S.Text = " "
 				End If
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				If Int4 >= ComboD.Text Then
 					Label4S.Text = "Success"
@@ -411,7 +409,7 @@ Friend Class FrmD10Roller
 					Label4S.Text = " "
 				End If
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				If Int5 >= ComboD.Text Then
 					Label5S.Text = "Success"
@@ -422,7 +420,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 6 dice to check
 			ElseIf Opt6.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -432,7 +430,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -442,7 +440,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -452,7 +450,7 @@ Friend Class FrmD10Roller
 					Label3S.Text = " "
 				End If
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				If Int4 >= ComboD.Text Then
 					Label4S.Text = "Success"
@@ -462,7 +460,7 @@ Friend Class FrmD10Roller
 					Label4S.Text = " "
 				End If
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				If Int5 >= ComboD.Text Then
 					Label5S.Text = "Success"
@@ -472,7 +470,7 @@ Friend Class FrmD10Roller
 					Label5S.Text = " "
 				End If
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				If Int6 >= ComboD.Text Then
 					Label6S.Text = "Success"
@@ -483,7 +481,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 7 dice to check
 			ElseIf Opt7.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -493,7 +491,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -503,7 +501,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -513,7 +511,7 @@ Friend Class FrmD10Roller
 					Label3S.Text = " "
 				End If
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				If Int4 >= ComboD.Text Then
 					Label4S.Text = "Success"
@@ -523,7 +521,7 @@ Friend Class FrmD10Roller
 					Label4S.Text = " "
 				End If
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				If Int5 >= ComboD.Text Then
 					Label5S.Text = "Success"
@@ -533,7 +531,7 @@ Friend Class FrmD10Roller
 					Label5S.Text = " "
 				End If
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				If Int6 >= ComboD.Text Then
 					Label6S.Text = "Success"
@@ -543,7 +541,7 @@ Friend Class FrmD10Roller
 					Label6S.Text = " "
 				End If
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 				If Int7 >= ComboD.Text Then
 					Label7S.Text = "Success"
@@ -554,7 +552,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 8 dice to check
 			ElseIf Opt8.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -564,7 +562,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -574,7 +572,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -584,7 +582,7 @@ Friend Class FrmD10Roller
 					Label3S.Text = " "
 				End If
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				If Int4 >= ComboD.Text Then
 					Label4S.Text = "Success"
@@ -594,7 +592,7 @@ Friend Class FrmD10Roller
 					Label4S.Text = " "
 				End If
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				If Int5 >= ComboD.Text Then
 					Label5S.Text = "Success"
@@ -604,7 +602,7 @@ Friend Class FrmD10Roller
 					Label5S.Text = " "
 				End If
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				If Int6 >= ComboD.Text Then
 					Label6S.Text = "Success"
@@ -614,7 +612,7 @@ Friend Class FrmD10Roller
 					Label6S.Text = " "
 				End If
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 				If Int7 >= ComboD.Text Then
 					Label7S.Text = "Success"
@@ -624,7 +622,7 @@ Friend Class FrmD10Roller
 					Label7S.Text = " "
 				End If
 				Randomize()
-				Int8 = CInt((9 * Rnd()) + 1)
+				Int8 = CInt(Int(10 * Rnd()) + 1)
 				Label8.Text = CStr(Int8)
 				If Int8 >= ComboD.Text Then
 					Label8S.Text = "Success"
@@ -635,7 +633,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 9 dice to check
 			ElseIf Opt9.Checked = True Then
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -645,7 +643,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -655,7 +653,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -665,7 +663,7 @@ Friend Class FrmD10Roller
 					Label3S.Text = " "
 				End If
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				If Int4 >= ComboD.Text Then
 					Label4S.Text = "Success"
@@ -675,7 +673,7 @@ Friend Class FrmD10Roller
 					Label4S.Text = " "
 				End If
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				If Int5 >= ComboD.Text Then
 					Label5S.Text = "Success"
@@ -685,7 +683,7 @@ Friend Class FrmD10Roller
 					Label5S.Text = " "
 				End If
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				If Int6 >= ComboD.Text Then
 					Label6S.Text = "Success"
@@ -695,7 +693,7 @@ Friend Class FrmD10Roller
 					Label6S.Text = " "
 				End If
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 				If Int7 >= ComboD.Text Then
 					Label7S.Text = "Success"
@@ -705,7 +703,7 @@ Friend Class FrmD10Roller
 					Label7S.Text = " "
 				End If
 				Randomize()
-				Int8 = CInt((9 * Rnd()) + 1)
+				Int8 = CInt(Int(10 * Rnd()) + 1)
 				Label8.Text = CStr(Int8)
 				If Int8 >= ComboD.Text Then
 					Label8S.Text = "Success"
@@ -715,7 +713,7 @@ Friend Class FrmD10Roller
 					Label8S.Text = " "
 				End If
 				Randomize()
-				Int9 = CInt((9 * Rnd()) + 1)
+				Int9 = CInt(Int(10 * Rnd()) + 1)
 				Label9.Text = CStr(Int9)
 				If Int9 >= ComboD.Text Then
 					Label9S.Text = "Success"
@@ -728,7 +726,7 @@ Friend Class FrmD10Roller
 			Else
 				' This branch also runs when no option is selected, including at startup, so ten
 				' dice are rolled and checked.
-				Int1 = CInt((9 * Rnd()) + 1)
+				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
@@ -738,7 +736,7 @@ Friend Class FrmD10Roller
 					Label1S.Text = " "
 				End If
 				Randomize()
-				Int2 = CInt((9 * Rnd()) + 1)
+				Int2 = CInt(Int(10 * Rnd()) + 1)
 				Label2.Text = CStr(Int2)
 				If Int2 >= ComboD.Text Then
 					Label2S.Text = "Success"
@@ -748,7 +746,7 @@ Friend Class FrmD10Roller
 					Label2S.Text = " "
 				End If
 				Randomize()
-				Int3 = CInt((9 * Rnd()) + 1)
+				Int3 = CInt(Int(10 * Rnd()) + 1)
 				Label3.Text = CStr(Int3)
 				If Int3 >= ComboD.Text Then
 					Label3S.Text = "Success"
@@ -758,7 +756,7 @@ Friend Class FrmD10Roller
 					Label3S.Text = " "
 				End If
 				Randomize()
-				Int4 = CInt((9 * Rnd()) + 1)
+				Int4 = CInt(Int(10 * Rnd()) + 1)
 				Label4.Text = CStr(Int4)
 				If Int4 >= ComboD.Text Then
 					Label4S.Text = "Success"
@@ -768,7 +766,7 @@ Friend Class FrmD10Roller
 					Label4S.Text = " "
 				End If
 				Randomize()
-				Int5 = CInt((9 * Rnd()) + 1)
+				Int5 = CInt(Int(10 * Rnd()) + 1)
 				Label5.Text = CStr(Int5)
 				If Int5 >= ComboD.Text Then
 					Label5S.Text = "Success"
@@ -778,7 +776,7 @@ Friend Class FrmD10Roller
 					Label5S.Text = " "
 				End If
 				Randomize()
-				Int6 = CInt((9 * Rnd()) + 1)
+				Int6 = CInt(Int(10 * Rnd()) + 1)
 				Label6.Text = CStr(Int6)
 				If Int6 >= ComboD.Text Then
 					Label6S.Text = "Success"
@@ -788,7 +786,7 @@ Friend Class FrmD10Roller
 					Label6S.Text = " "
 				End If
 				Randomize()
-				Int7 = CInt((9 * Rnd()) + 1)
+				Int7 = CInt(Int(10 * Rnd()) + 1)
 				Label7.Text = CStr(Int7)
 				If Int7 >= ComboD.Text Then
 					Label7S.Text = "Success"
@@ -798,7 +796,7 @@ Friend Class FrmD10Roller
 					Label7S.Text = " "
 				End If
 				Randomize()
-				Int8 = CInt((9 * Rnd()) + 1)
+				Int8 = CInt(Int(10 * Rnd()) + 1)
 				Label8.Text = CStr(Int8)
 				If Int8 >= ComboD.Text Then
 					Label8S.Text = "Success"
@@ -808,7 +806,7 @@ Friend Class FrmD10Roller
 					Label8S.Text = " "
 				End If
 				Randomize()
-				Int9 = CInt((9 * Rnd()) + 1)
+				Int9 = CInt(Int(10 * Rnd()) + 1)
 				Label9.Text = CStr(Int9)
 				If Int9 >= ComboD.Text Then
 					Label9S.Text = "Success"
@@ -818,7 +816,7 @@ Friend Class FrmD10Roller
 					Label9S.Text = " "
 				End If
 				Randomize()
-				Int10 = CInt((9 * Rnd()) + 1)
+				Int10 = CInt(Int(10 * Rnd()) + 1)
 				Label10.Text = CStr(Int10)
 				If Int10 >= ComboD.Text Then
 					Label10S.Text = "Success"

@@ -94,6 +94,22 @@ Public Class FrmD10RollerTests
 	End Sub
 
 	<Fact>
+	Public Sub RollGivesEveryFaceTheSameOdds()
+		' 3000 dice give each face about 300; a 1 or a 10 half as likely would come near 167.
+		Dim counts(10) As Integer
+		Form.Opt10.PerformClick()
+		For roll = 1 To 300
+			Form.CmdRoll.PerformClick()
+			For n = 1 To 10
+				counts(Integer.Parse(Die(n))) += 1
+			Next
+		Next
+		For face = 1 To 10
+			Assert.InRange(counts(face), 230, 370)
+		Next
+	End Sub
+
+	<Fact>
 	Public Sub ClearBlanksEveryDieAfterARoll()
 		' Against a difficulty of 2 every die reads Success or Botch, so every status needs clearing.
 		Form.Check.Checked = True
