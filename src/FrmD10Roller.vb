@@ -252,6 +252,12 @@ Friend Class FrmD10Roller
 			End If
 			'if checking against difficulties
 		Else
+			' The combo is editable, and text that is not a number can't be compared with a die,
+			' so nothing is rolled until the difficulty is a number.
+			If Not IsNumeric(ComboD.Text) Then
+				MsgBox("The difficulty must be a number.")
+				Exit Sub
+			End If
 			'if 1 die to check
 			If Opt1.Checked = True Then
 				' In checking mode each die is rolled, shown and judged before the next one is
@@ -260,9 +266,7 @@ Friend Class FrmD10Roller
 				Label1.Text = CStr(Int1)
 				' Comparing an Integer with the combo text converts the text to a number, so the
 				' test is numeric. A 10 against "6" is a success, even though "10" sorts below "6"
-				' as a string. The combo is editable, so text that is not a number raises an
-				' InvalidCastException here. That happens after this die's value is shown, and any
-				' later dice keep the "-" placeholder.
+				' as a string.
 				If Int1 >= ComboD.Text Then
 					Label1S.Text = "Success"
 				ElseIf Int1 = 1 Then

@@ -82,15 +82,24 @@ Public Class FrmD10RollerTests
 	End Sub
 
 	<Fact>
-	Public Sub DifficultyThatIsNotANumberStopsAfterTheFirstDie()
+	Public Sub DifficultyThatIsNotANumberRollsNothingAndSaysSo()
 		Form.Check.Checked = True
 		Form.Opt10.PerformClick()
-		Form.ComboD.Text = "six"
-		Assert.Throws(Of InvalidCastException)(Sub() Form.CmdRoll.PerformClick())
-		Assert.InRange(Integer.Parse(Die(1)), 1, 10)
-		For n = 2 To 10
-			Assert.Equal("-", Die(n))
-		Next
+		Form.ComboD.Text = ""
+		' The message box is modal, so a timer on this thread closes it.
+		Dim message As System.Windows.Forms.Form = Nothing
+		Dim open = System.Windows.Forms.Application.OpenForms
+		Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
+		AddHandler timer.Tick, Sub()
+			                       timer.Stop()
+			                       message = open(open.Count - 1)
+			                       message.Close()
+		                       End Sub
+		timer.Start()
+		Form.CmdRoll.PerformClick()
+		timer.Dispose()
+		Assert.NotSame(Form, message)
+		AssertEveryDieBlank()
 	End Sub
 
 	<Fact>
