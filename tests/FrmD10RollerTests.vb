@@ -106,12 +106,8 @@ Public Class FrmD10RollerTests
 	Public Sub RollGivesEveryFaceTheSameOdds()
 		' 3000 dice give each face about 300; a 1 or a 10 half as likely would come near 167.
 		Dim counts(10) As Integer
-		Form.Opt10.PerformClick()
 		For roll = 1 To 300
-			Form.CmdRoll.PerformClick()
-			For n = 1 To 10
-				counts(Integer.Parse(Die(n))) += 1
-			Next
+			RollAndCheck(10, Sub(n, value) counts(value) += 1)
 		Next
 		For face = 1 To 10
 			Assert.InRange(counts(face), 230, 370)
