@@ -10,7 +10,6 @@ Friend Class FrmD10Roller
 		InitializeComponent()
 	End Sub
 
-	Dim IntRand As Integer
 	''' <summary>
 	''' Each field keeps the last value of its die between clicks. A roll with fewer dice leaves the
 	''' higher fields at their old values; only the labels are used for display.
