@@ -104,13 +104,15 @@ Public Class FrmD10RollerTests
 
 	<Fact>
 	Public Sub RollGivesEveryFaceTheSameOdds()
-		' 3000 dice give each face about 300; a 1 or a 10 half as likely would come near 167.
+		' 30000 dice give each face about 3000; a 1 or a 10 half as likely would come near 1667.
+		' Randomize reseeds from the timer before each die, so dice rolled within one tick hang
+		' together, and over a few hundred rolls a count could stray by a quarter.
 		Dim counts(10) As Integer
-		For roll = 1 To 300
+		For roll = 1 To 3000
 			RollAndCheck(10, Sub(n, value) counts(value) += 1)
 		Next
 		For face = 1 To 10
-			Assert.InRange(counts(face), 230, 370)
+			Assert.InRange(counts(face), 2400, 3600)
 		Next
 	End Sub
 
