@@ -218,7 +218,7 @@ Friend Class FrmD10Roller
 				Label9.Text = CStr(Int9)
 			Else
 				' This branch also runs when no option is selected. The designer checks none, so
-				' that is the state at startup, and ten dice are rolled.
+				' that is the state until the shown form focuses Opt1, which checks it.
 				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
 				Randomize()
@@ -727,7 +727,7 @@ Friend Class FrmD10Roller
 				End If
 				'if 10 dice to check
 			Else
-				' This branch also runs when no option is selected, including at startup, so ten
+				' This branch also runs when no option is selected, before the shown form checks Opt1, so ten
 				' dice are rolled and checked.
 				Int1 = CInt(Int(10 * Rnd()) + 1)
 				Label1.Text = CStr(Int1)
